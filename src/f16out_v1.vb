@@ -70,6 +70,7 @@ L0:     txtCom.Text = COM
 L1:     COM = 1
         BAUD = 9600
         ID = 1
+        FileClose(1)
         GoTo L0
     End Sub
     ''' <summary>

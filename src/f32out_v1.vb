@@ -81,6 +81,7 @@ L1:
         COM = 1
         BAUD = 9600
         ID = 1
+        FileClose(1)
         GoTo L0
     End Sub
 

@@ -55,6 +55,7 @@ L1:
         COM = 1
         BAUD = 9600
         ID = 1
+        FileClose(1)
         GoTo L0
 
 

@@ -49,6 +49,7 @@ L1:
         BAUD = 9600
         ID = 1
 
+        FileClose(1)
         GoTo L0
     End Sub
     Private Sub TimerTry_Tick(sender As Object, e As EventArgs) Handles TimerTry.Tick

@@ -59,6 +59,7 @@ L1:
         txtID2.Text = "1"
         txtID3.Text = "2"
         txtID4.Text = "3"
+        FileClose(1)
         GoTo L0
     End Sub
     Private Sub cmdButSave_Click(sender As Object, e As EventArgs) Handles cmdButSave.Click
