@@ -1,0 +1,45 @@
+Imports System.IO
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Each test works in a fresh temporary folder, since the panels read and write AppMem in the
+''' current folder.
+''' </summary>
+Public MustInherit Class PanelTest
+    Implements IDisposable
+
+    Private ReadOnly OldFolder As String = Environment.CurrentDirectory
+    Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly Forms As New List(Of Form)
+
+    Protected Sub New()
+        Directory.CreateDirectory(Folder)
+        Environment.CurrentDirectory = Folder
+    End Sub
+
+    ''' <summary>Creates the panel and shows it, which runs its Load.</summary>
+    Protected Function Open(FormType As Type) As Form
+        Dim f As Form = Activator.CreateInstance(FormType)
+        Forms.Add(f)
+        f.Show()
+        Return f
+    End Function
+
+    Protected Shared Function Field(f As Form, Name As String) As Control
+        Return f.Controls.Find(Name, True)(0)
+    End Function
+
+    Protected Shared Function TimerTry(f As Form) As Timer
+        Return f.GetType().GetProperty("TimerTry", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Forms
+            f.Dispose()
+        Next
+        Environment.CurrentDirectory = OldFolder
+        Directory.Delete(Folder, True)
+    End Sub
+End Class

@@ -1,0 +1,83 @@
+Imports System.IO
+
+Public Class SettingsTests
+    Inherits PanelTest
+
+    <Theory>
+    <InlineData(GetType(f4out_v1), "1")>
+    <InlineData(GetType(f8out_v1), "1")>
+    <InlineData(GetType(f16out_v1), "1")>
+    <InlineData(GetType(f32out_v1), "1")>
+    <InlineData(GetType(fRFC4ID_v2), "")>
+    Public Sub StartWithoutAppMemGetsDefaultsAndRunsTheTrial(FormType As Type, DefaultID As String)
+        Dim f = Open(FormType)
+
+        Assert.Equal("1", Field(f, "txtCom").Text)
+        Assert.Equal("9600", Field(f, "txtBaud").Text)
+        Assert.Equal(DefaultID, Field(f, "txtID").Text)
+        If FormType Is GetType(fRFC4ID_v2) Then
+            Assert.Equal({"0", "1", "2", "3"}, {"txtID1", "txtID2", "txtID3", "txtID4"}.Select(Function(n) Field(f, n).Text))
+        End If
+        Assert.Equal("Try", Field(f, "txtSPass").Text)
+        Assert.True(TimerTry(f).Enabled)
+    End Sub
+
+    <Theory>
+    <InlineData(GetType(f4out_v1))>
+    <InlineData(GetType(f8out_v1))>
+    <InlineData(GetType(f16out_v1))>
+    <InlineData(GetType(f32out_v1))>
+    <InlineData(GetType(fRFC4ID_v2))>
+    Public Sub SavedFieldsComeBackInANewInstance(FormType As Type)
+        ' Every text box but the message and the unlock code is a saved field.
+        Dim f = Open(FormType)
+        Dim Boxes = AllBoxes(f).Where(Function(b) b.Name <> "txtMsg" AndAlso b.Name <> "txtSPass").ToList()
+        For Each b In Boxes
+            b.Text = "v, " & b.Name
+        Next
+        CType(Field(f, "cmdButSave"), Button).PerformClick()
+
+        Dim g = Open(FormType)
+        For Each b In Boxes
+            Assert.Equal("v, " & b.Name, Field(g, b.Name).Text)
+        Next
+    End Sub
+
+    <Theory>
+    <InlineData(GetType(f4out_v1), """5"",""19200"",""7"",""a"",""b"",""c"",""Code"",""N1""", "txtName1", "N1", "txtName2", "MyLabel2")>
+    <InlineData(GetType(f8out_v1), """5"",""19200"",""7"",""a"",""b"",""c"",""Code"",""N1""", "txtName1", "N1", "txtName2", "MyLabel2")>
+    <InlineData(GetType(f16out_v1), """5"",""19200"",""7"",""a"",""b"",""c"",""Code"",""N1""", "txtName1", "N1", "txtName2", "MyLabel2")>
+    <InlineData(GetType(f32out_v1), """5"",""19200"",""7"",""a"",""b"",""c"",""Code"",""N1""", "txtName1", "N1", "txtName2", "MyLabel2")>
+    <InlineData(GetType(fRFC4ID_v2), """5"",""19200"",""7"",""Code"",""9"",""8"",""7"",""6"",""L1""", "txtID1labelV1", "L1", "txtID1labelV2", "MyLabelV02")>
+    Public Sub AnAppMemThatEndsEarlyKeepsWhatWasReadAndResetsThePort(FormType As Type, AppMem As String, ReadName As String, ReadValue As String, UnreadName As String, UnreadValue As String)
+        File.WriteAllText("AppMem", AppMem & vbCrLf)
+        Dim f = Open(FormType)
+
+        Assert.Equal(ReadValue, Field(f, ReadName).Text)
+        Assert.Equal(UnreadValue, Field(f, UnreadName).Text)
+        Assert.Equal("1", Field(f, "txtCom").Text)
+        Assert.Equal("9600", Field(f, "txtBaud").Text)
+        If FormType Is GetType(fRFC4ID_v2) Then
+            Assert.Equal("", Field(f, "txtID").Text)
+            Assert.Equal({"0", "1", "2", "3"}, {"txtID1", "txtID2", "txtID3", "txtID4"}.Select(Function(n) Field(f, n).Text))
+        Else
+            Assert.Equal("1", Field(f, "txtID").Text)
+            Assert.Equal({"a", "b", "c"}, {"txtOpt1", "txtOpt2", "txtOpt3"}.Select(Function(n) Field(f, n).Text))
+        End If
+        Assert.Equal("Try", Field(f, "txtSPass").Text)
+        Assert.True(TimerTry(f).Enabled)
+
+        ' The short file is closed again, so Save can write it whole.
+        CType(Field(f, "cmdButSave"), Button).PerformClick()
+        Assert.StartsWith("""1"",""9600"",", File.ReadAllText("AppMem"))
+    End Sub
+
+    Private Shared Iterator Function AllBoxes(c As Control) As IEnumerable(Of TextBox)
+        For Each child As Control In c.Controls
+            If TypeOf child Is TextBox Then Yield child
+            For Each b In AllBoxes(child)
+                Yield b
+            Next
+        Next
+    End Function
+End Class
