@@ -31,11 +31,20 @@ Public MustInherit Class PanelTest
         Return f.Controls.Find(Name, True)(0)
     End Function
 
+    Protected Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
+        For Each child As Control In c.Controls
+            Yield child
+            For Each grandchild In AllControls(child)
+                Yield grandchild
+            Next
+        Next
+    End Function
+
     Protected Shared Function TimerTry(f As Form) As Timer
         Return f.GetType().GetProperty("TimerTry", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
     End Function
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
         For Each f In Forms
             f.Dispose()
         Next

@@ -31,7 +31,7 @@ Public Class SettingsTests
     Public Sub SavedFieldsComeBackInANewInstance(FormType As Type)
         ' Every text box but the message and the unlock code is a saved field.
         Dim f = Open(FormType)
-        Dim Boxes = AllBoxes(f).Where(Function(b) b.Name <> "txtMsg" AndAlso b.Name <> "txtSPass").ToList()
+        Dim Boxes = AllControls(f).OfType(Of TextBox).Where(Function(b) b.Name <> "txtMsg" AndAlso b.Name <> "txtSPass").ToList()
         For Each b In Boxes
             b.Text = "v, " & b.Name
         Next
@@ -72,12 +72,4 @@ Public Class SettingsTests
         Assert.StartsWith("""1"",""9600"",", File.ReadAllText("AppMem"))
     End Sub
 
-    Private Shared Iterator Function AllBoxes(c As Control) As IEnumerable(Of TextBox)
-        For Each child As Control In c.Controls
-            If TypeOf child Is TextBox Then Yield child
-            For Each b In AllBoxes(child)
-                Yield b
-            Next
-        Next
-    End Function
 End Class
