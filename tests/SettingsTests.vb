@@ -4,19 +4,24 @@ Public Class SettingsTests
     Inherits PanelTest
 
     <Theory>
-    <InlineData(GetType(f4out_v1), "1")>
-    <InlineData(GetType(f8out_v1), "1")>
-    <InlineData(GetType(f16out_v1), "1")>
-    <InlineData(GetType(f32out_v1), "1")>
-    <InlineData(GetType(fRFC4ID_v2), "")>
-    Public Sub StartWithoutAppMemGetsDefaultsAndRunsTheTrial(FormType As Type, DefaultID As String)
-        Dim f = Open(FormType)
+    <InlineData(GetType(f4out_v1))>
+    <InlineData(GetType(f8out_v1))>
+    <InlineData(GetType(f16out_v1))>
+    <InlineData(GetType(f32out_v1))>
+    <InlineData(GetType(fRFC4ID_v2))>
+    Public Sub StartWithoutAppMemGetsDefaultsAndRunsTheTrial(FormType As Type)
+        AssertDefaultPortAndTrial(Open(FormType))
+    End Sub
 
+    ''' <summary>COM 1, BAUD 9600, ID 1 (four boards: no ID, boards 0 to 3), and the trial running.</summary>
+    Private Shared Sub AssertDefaultPortAndTrial(f As Form)
         Assert.Equal("1", Field(f, "txtCom").Text)
         Assert.Equal("9600", Field(f, "txtBaud").Text)
-        Assert.Equal(DefaultID, Field(f, "txtID").Text)
-        If FormType Is GetType(fRFC4ID_v2) Then
+        If TypeOf f Is fRFC4ID_v2 Then
+            Assert.Equal("", Field(f, "txtID").Text)
             Assert.Equal({"0", "1", "2", "3"}, {"txtID1", "txtID2", "txtID3", "txtID4"}.Select(Function(n) Field(f, n).Text))
+        Else
+            Assert.Equal("1", Field(f, "txtID").Text)
         End If
         Assert.Equal("Try", Field(f, "txtSPass").Text)
         Assert.True(TimerTry(f).Enabled)
@@ -55,21 +60,13 @@ Public Class SettingsTests
 
         Assert.Equal(ReadValue, Field(f, ReadName).Text)
         Assert.Equal(UnreadValue, Field(f, UnreadName).Text)
-        Assert.Equal("1", Field(f, "txtCom").Text)
-        Assert.Equal("9600", Field(f, "txtBaud").Text)
-        If FormType Is GetType(fRFC4ID_v2) Then
-            Assert.Equal("", Field(f, "txtID").Text)
-            Assert.Equal({"0", "1", "2", "3"}, {"txtID1", "txtID2", "txtID3", "txtID4"}.Select(Function(n) Field(f, n).Text))
-        Else
-            Assert.Equal("1", Field(f, "txtID").Text)
+        If Not TypeOf f Is fRFC4ID_v2 Then
             Assert.Equal({"a", "b", "c"}, {"txtOpt1", "txtOpt2", "txtOpt3"}.Select(Function(n) Field(f, n).Text))
         End If
-        Assert.Equal("Try", Field(f, "txtSPass").Text)
-        Assert.True(TimerTry(f).Enabled)
+        AssertDefaultPortAndTrial(f)
 
         ' The short file is closed again, so Save can write it whole.
         CType(Field(f, "cmdButSave"), Button).PerformClick()
         Assert.StartsWith("""1"",""9600"",", File.ReadAllText("AppMem"))
     End Sub
-
 End Class
