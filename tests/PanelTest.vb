@@ -14,6 +14,9 @@ Public MustInherit Class PanelTest
     Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Private ReadOnly Forms As New List(Of Form)
 
+    Public Shared ReadOnly Property Panels As New TheoryData(Of Type) From
+        {GetType(f4out_v1), GetType(f8out_v1), GetType(f16out_v1), GetType(f32out_v1), GetType(fRFC4ID_v2)}
+
     Protected Sub New()
         Directory.CreateDirectory(Folder)
         Environment.CurrentDirectory = Folder

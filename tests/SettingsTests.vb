@@ -4,11 +4,7 @@ Public Class SettingsTests
     Inherits PanelTest
 
     <Theory>
-    <InlineData(GetType(f4out_v1))>
-    <InlineData(GetType(f8out_v1))>
-    <InlineData(GetType(f16out_v1))>
-    <InlineData(GetType(f32out_v1))>
-    <InlineData(GetType(fRFC4ID_v2))>
+    <MemberData(NameOf(Panels), MemberType:=GetType(PanelTest))>
     Public Sub StartWithoutAppMemGetsDefaultsAndRunsTheTrial(FormType As Type)
         AssertDefaultPortAndTrial(Open(FormType))
     End Sub
@@ -28,11 +24,7 @@ Public Class SettingsTests
     End Sub
 
     <Theory>
-    <InlineData(GetType(f4out_v1))>
-    <InlineData(GetType(f8out_v1))>
-    <InlineData(GetType(f16out_v1))>
-    <InlineData(GetType(f32out_v1))>
-    <InlineData(GetType(fRFC4ID_v2))>
+    <MemberData(NameOf(Panels), MemberType:=GetType(PanelTest))>
     Public Sub SavedFieldsComeBackInANewInstance(FormType As Type)
         ' Every text box but the message and the unlock code is a saved field.
         Dim f = Open(FormType)
