@@ -37,29 +37,30 @@ Module RelayBoard
                 Command.Append(ChrW(b))
                 Continue Do
             End If
-            If Command.Length = 0 Then Continue Do
+            Dim Said = Command.ToString()
+            Command.Clear()
+            If Said = "" Then Continue Do
 
             Dim Answer As String = Nothing, Shown As String = ""
-            Dim Switch = Regex.Match(Command.ToString(), "^(.+)O([1-9]|[12][0-9]|3[0-2])([HL])$")
-            Dim Value = Regex.Match(Command.ToString(), "^(.+)V0[12]$")
+            Dim Switch = Regex.Match(Said, "^(.+)O([1-9]|[12][0-9]|3[0-2])([HL])$")
+            Dim Value = Regex.Match(Said, "^(.+)V0[12]$")
             If Switch.Success AndAlso Outputs.ContainsKey(Switch.Groups(1).Value) Then
                 Dim Board = Outputs(Switch.Groups(1).Value)
                 Board(CInt(Switch.Groups(2).Value)) = Switch.Groups(3).Value = "H"
-                Answer = Command.ToString()
+                Answer = Said
                 Shown = "   (on: " & String.Join(" ", Enumerable.Range(1, 32).Where(Function(n) Board(n))) & ")"
             ElseIf Value.Success AndAlso Outputs.ContainsKey(Value.Groups(1).Value) Then
-                Answer = Command.ToString() & "=" & If(Values.ContainsKey(Command.ToString()), Values(Command.ToString()), "0")
+                Answer = Said & "=" & If(Values.ContainsKey(Said), Values(Said), "0")
             End If
 
             If Answer Is Nothing Then
-                Console.WriteLine(Command.ToString() & " -> no answer")
+                Console.WriteLine(Said & " -> no answer")
             Else
                 Dim Bytes = Encoding.ASCII.GetBytes(Answer & vbCrLf)
                 BoardOut.Write(Bytes, 0, Bytes.Length)
                 BoardOut.Flush()
-                Console.WriteLine(Command.ToString() & " -> " & Answer & Shown)
+                Console.WriteLine(Said & " -> " & Answer & Shown)
             End If
-            Command.Clear()
         Loop
     End Sub
 End Module
