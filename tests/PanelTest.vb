@@ -34,6 +34,10 @@ Public MustInherit Class PanelTest
         Return f.Controls.Find(Name, True)(0)
     End Function
 
+    Protected Shared Sub Press(f As Form, ButtonName As String)
+        CType(Field(f, ButtonName), Button).PerformClick()
+    End Sub
+
     Protected Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
         For Each child As Control In c.Controls
             Yield child

@@ -10,7 +10,7 @@ Public Class SerialTests
 
     Private ReadOnly Socat As Process = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=COM1 pty,raw,echo=0,link=BOARD-END") With
         {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
-    Private BoardIn, BoardOut As FileStream
+    Private ReadOnly BoardIn, BoardOut As FileStream
 
     Public Sub New()
         Do Until File.Exists(Path.Combine(Folder, "COM1")) AndAlso File.Exists(Path.Combine(Folder, "BOARD-END"))
@@ -44,7 +44,7 @@ Public Class SerialTests
 
     Private Function Click(f As Form, ButtonName As String, Answer As String) As String
         Dim Sent = Board(Answer)
-        CType(Field(f, ButtonName), Button).PerformClick()
+        Press(f, ButtonName)
         Return Sent.Result
     End Function
 
@@ -104,12 +104,12 @@ Public Class SerialTests
         Assert.Equal(Failed, Field(f, "txtMsg").Text)
 
         Field(f, "txtBaud").Text = "fast"
-        CType(Field(f, ButtonName), Button).PerformClick()
+        Press(f, ButtonName)
         Assert.Equal(Failed, Field(f, "txtMsg").Text)
 
         Field(f, "txtBaud").Text = "9600"
         Field(f, "txtCom").Text = "9"
-        CType(Field(f, ButtonName), Button).PerformClick()
+        Press(f, ButtonName)
         Assert.Equal(Failed, Field(f, "txtMsg").Text)
         Assert.Equal(Before, Buttons(f))
     End Sub

@@ -32,7 +32,7 @@ Public Class SettingsTests
         For Each b In Boxes
             b.Text = "v, " & b.Name
         Next
-        CType(Field(f, "cmdButSave"), Button).PerformClick()
+        Press(f, "cmdButSave")
 
         Dim g = Open(FormType)
         For Each b In Boxes
@@ -58,7 +58,7 @@ Public Class SettingsTests
         AssertDefaultPortAndTrial(f)
 
         ' The short file is closed again, so Save can write it whole.
-        CType(Field(f, "cmdButSave"), Button).PerformClick()
+        Press(f, "cmdButSave")
         Assert.StartsWith("""1"",""9600"",", File.ReadAllText("AppMem"))
     End Sub
 End Class
