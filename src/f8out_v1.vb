@@ -20,7 +20,8 @@ Public Class f8out_v1
     Private Sub LoadSettings()
         On Error GoTo L1
         ' Fields must be read in the same order MySaveSettings writes them. Any failure, such as
-        ' no AppMem file, jumps to L1, and fields read before it keep their values.
+        ' no AppMem file, jumps to L1. Text boxes read before it keep their values, and COM, BAUD
+        ' and ID get their defaults.
         FileOpen(1, "AppMem", OpenMode.Input, OpenAccess.Default, OpenShare.Shared)
         Input(1, COM)
         Input(1, BAUD)
