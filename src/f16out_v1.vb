@@ -9,7 +9,7 @@ Public Class f16out_v1
     Dim ID As String
     Dim UPort As String
 
-    Private Sub My16out_v1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub f16out_v1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "QuanoNo.com: " & Me.Name
 
         Call LoadSettings()

@@ -8,7 +8,7 @@ Public Class f32out_v1
     Dim SPass As String
     Dim Opt1, Opt2, Opt3 As String
     Dim COM, BAUD, ID, UPort As String
-    Private Sub My16out_v1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub f32out_v1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "QuanoNo.com: " & Me.Name
         Call LoadSettings()
         ' This must run after LoadSettings, because that is where txtSPass gets its saved value. A

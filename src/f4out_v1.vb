@@ -4,7 +4,7 @@ Public Class f4out_v1
     'For firs time Save all
     Dim MyTryTime As Integer
 
-    Private Sub My16out_v1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub f4out_v1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "devicetools.example: " & Me.Name
         LoadSettings()
 

@@ -3,7 +3,7 @@ Public Class f8out_v1
     Dim SPass, Opt1, Opt2, Opt3, COM, BAUD, ID, UPort As String
 
 
-    Private Sub My16out_v1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub f8out_v1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "vendor.example: " & Me.Name
         LoadSettings()
 

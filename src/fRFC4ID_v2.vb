@@ -11,7 +11,7 @@ Public Class fRFC4ID_v2
     Dim BAUD As String
     Dim ID As String
     Dim UPort As String
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub fRFC4ID_v2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "relaydesk.example: " & Me.Name
 
         LoadSettings()
