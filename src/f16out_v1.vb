@@ -217,9 +217,9 @@ L1:     COM = 1
         SerialPort1.PortName = "COM" + txtCom.Text
         SerialPort1.BaudRate = txtBaud.Text
         SerialPort1.Open()
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
-        SerialPort1.Write(UPort & Chr(13))
+        SerialPort1.Write(UPort & vbCr)
         ' After 2000 ms with no line ending, ReadLine throws and control jumps to L0.
         SerialPort1.ReadTimeout = 2000
         RecMes = SerialPort1.ReadLine

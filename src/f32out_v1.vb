@@ -309,8 +309,8 @@ L1:
         SerialPort1.Open()
         ' A bare carriage return goes out before the command, and every command ends with one.
         ' Keep both, in this order.
-        SerialPort1.Write(Chr(13))
-        SerialPort1.Write(UPort & Chr(13))
+        SerialPort1.Write(vbCr)
+        SerialPort1.Write(UPort & vbCr)
         ' This is set after the writes but before ReadLine, so it covers the wait for the reply:
         ' 2000 ms.
         SerialPort1.ReadTimeout = 2000

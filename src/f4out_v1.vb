@@ -122,8 +122,8 @@ L1:
         SerialPort1.PortName = "COM" & txtCom.Text
         SerialPort1.BaudRate = txtBaud.Text
         SerialPort1.Open()
-        SerialPort1.Write(Chr(13))
-        SerialPort1.Write(UPort & Chr(13))
+        SerialPort1.Write(vbCr)
+        SerialPort1.Write(UPort & vbCr)
         SerialPort1.ReadTimeout = 2000
         Dim LastData As String = SerialPort1.ReadLine
         txtMsg.Text = LastData
