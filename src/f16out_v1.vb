@@ -207,7 +207,6 @@ L1:     COM = 1
 
     Private Sub Port()
         Dim RecMes As String
-        Dim Rec As Integer
 
         txtMsg.Text = "Send..."
         ' From here on, a bad port name, a non-numeric baud rate, an open failure or a read
@@ -227,8 +226,7 @@ L1:     COM = 1
         ' ReadLine stops at "\n" and drops it. Cutting one more character strips the trailing
         ' carriage return, so "1O3H" CR LF compares as "1O3H". An empty reply makes Left throw,
         ' and control goes to L0.
-        Rec = Len(RecMes)
-        RecMes = Microsoft.VisualBasic.Left(RecMes, Rec - 1)
+        RecMes = Microsoft.VisualBasic.Left(RecMes, Len(RecMes) - 1)
 
         ' Only a reply naming the current ID and one output changes a colour. Any other reply
         ' leaves every button as it was, but it is still shown in txtMsg.

@@ -295,8 +295,7 @@ L1:
     ''' port is opened and closed on every call.
     ''' </summary>
     Private Sub Port()
-        Dim mystr0 As String
-        Dim myL As Integer
+        Dim Reply As String
 
         txtMsg.Text = "Send..."
         ' Any failure from here on jumps to L0: a bad port number, non-numeric baud text, an open
@@ -319,109 +318,108 @@ L1:
         ' controller's last character before it is dropped two lines down, so a reply of "1O5H"
         ' plus CR and LF becomes "1O5H". If the line is empty, the length minus one is -1, Left
         ' throws, and the handler at L0 runs.
-        mystr0 = SerialPort1.ReadLine
-        txtMsg.Text = mystr0
-        myL = Len(mystr0)
-        mystr0 = Strings.Left(mystr0, myL - 1)
+        Reply = SerialPort1.ReadLine
+        txtMsg.Text = Reply
+        Reply = Strings.Left(Reply, Len(Reply) - 1)
 
         ' A button's colour changes only when the reply is exactly the current ID plus "O", the
         ' output number and "H" or "L". Lime means the device reported the output on, and Snow
         ' means off. A reply that matches nothing leaves every button unchanged.
-        If mystr0 = txtID.Text & "O1H" Then Button1.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O1L" Then Button1.BackColor = Color.Snow
+        If Reply = txtID.Text & "O1H" Then Button1.BackColor = Color.Lime
+        If Reply = txtID.Text & "O1L" Then Button1.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O2H" Then Button2.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O2L" Then Button2.BackColor = Color.Snow
+        If Reply = txtID.Text & "O2H" Then Button2.BackColor = Color.Lime
+        If Reply = txtID.Text & "O2L" Then Button2.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O3H" Then Button3.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O3L" Then Button3.BackColor = Color.Snow
+        If Reply = txtID.Text & "O3H" Then Button3.BackColor = Color.Lime
+        If Reply = txtID.Text & "O3L" Then Button3.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O4H" Then Button4.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O4L" Then Button4.BackColor = Color.Snow
+        If Reply = txtID.Text & "O4H" Then Button4.BackColor = Color.Lime
+        If Reply = txtID.Text & "O4L" Then Button4.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O5H" Then Button5.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O5L" Then Button5.BackColor = Color.Snow
+        If Reply = txtID.Text & "O5H" Then Button5.BackColor = Color.Lime
+        If Reply = txtID.Text & "O5L" Then Button5.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O6H" Then Button6.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O6L" Then Button6.BackColor = Color.Snow
+        If Reply = txtID.Text & "O6H" Then Button6.BackColor = Color.Lime
+        If Reply = txtID.Text & "O6L" Then Button6.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O7H" Then Button7.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O7L" Then Button7.BackColor = Color.Snow
+        If Reply = txtID.Text & "O7H" Then Button7.BackColor = Color.Lime
+        If Reply = txtID.Text & "O7L" Then Button7.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O8H" Then Button8.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O8L" Then Button8.BackColor = Color.Snow
+        If Reply = txtID.Text & "O8H" Then Button8.BackColor = Color.Lime
+        If Reply = txtID.Text & "O8L" Then Button8.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O9H" Then Button9.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O9L" Then Button9.BackColor = Color.Snow
+        If Reply = txtID.Text & "O9H" Then Button9.BackColor = Color.Lime
+        If Reply = txtID.Text & "O9L" Then Button9.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O10H" Then Button10.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O10L" Then Button10.BackColor = Color.Snow
+        If Reply = txtID.Text & "O10H" Then Button10.BackColor = Color.Lime
+        If Reply = txtID.Text & "O10L" Then Button10.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O11H" Then Button11.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O11L" Then Button11.BackColor = Color.Snow
+        If Reply = txtID.Text & "O11H" Then Button11.BackColor = Color.Lime
+        If Reply = txtID.Text & "O11L" Then Button11.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O12H" Then Button12.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O12L" Then Button12.BackColor = Color.Snow
+        If Reply = txtID.Text & "O12H" Then Button12.BackColor = Color.Lime
+        If Reply = txtID.Text & "O12L" Then Button12.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O13H" Then Button13.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O13L" Then Button13.BackColor = Color.Snow
+        If Reply = txtID.Text & "O13H" Then Button13.BackColor = Color.Lime
+        If Reply = txtID.Text & "O13L" Then Button13.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O14H" Then Button14.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O14L" Then Button14.BackColor = Color.Snow
+        If Reply = txtID.Text & "O14H" Then Button14.BackColor = Color.Lime
+        If Reply = txtID.Text & "O14L" Then Button14.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O15H" Then Button15.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O15L" Then Button15.BackColor = Color.Snow
+        If Reply = txtID.Text & "O15H" Then Button15.BackColor = Color.Lime
+        If Reply = txtID.Text & "O15L" Then Button15.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O16H" Then Button16.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O16L" Then Button16.BackColor = Color.Snow
+        If Reply = txtID.Text & "O16H" Then Button16.BackColor = Color.Lime
+        If Reply = txtID.Text & "O16L" Then Button16.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O17H" Then Button17.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O17L" Then Button17.BackColor = Color.Snow
+        If Reply = txtID.Text & "O17H" Then Button17.BackColor = Color.Lime
+        If Reply = txtID.Text & "O17L" Then Button17.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O18H" Then Button18.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O18L" Then Button18.BackColor = Color.Snow
+        If Reply = txtID.Text & "O18H" Then Button18.BackColor = Color.Lime
+        If Reply = txtID.Text & "O18L" Then Button18.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O19H" Then Button19.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O19L" Then Button19.BackColor = Color.Snow
+        If Reply = txtID.Text & "O19H" Then Button19.BackColor = Color.Lime
+        If Reply = txtID.Text & "O19L" Then Button19.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O20H" Then Button20.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O20L" Then Button20.BackColor = Color.Snow
+        If Reply = txtID.Text & "O20H" Then Button20.BackColor = Color.Lime
+        If Reply = txtID.Text & "O20L" Then Button20.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O21H" Then Button21.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O21L" Then Button21.BackColor = Color.Snow
+        If Reply = txtID.Text & "O21H" Then Button21.BackColor = Color.Lime
+        If Reply = txtID.Text & "O21L" Then Button21.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O22H" Then Button22.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O22L" Then Button22.BackColor = Color.Snow
+        If Reply = txtID.Text & "O22H" Then Button22.BackColor = Color.Lime
+        If Reply = txtID.Text & "O22L" Then Button22.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O23H" Then Button23.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O23L" Then Button23.BackColor = Color.Snow
+        If Reply = txtID.Text & "O23H" Then Button23.BackColor = Color.Lime
+        If Reply = txtID.Text & "O23L" Then Button23.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O24H" Then Button24.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O24L" Then Button24.BackColor = Color.Snow
+        If Reply = txtID.Text & "O24H" Then Button24.BackColor = Color.Lime
+        If Reply = txtID.Text & "O24L" Then Button24.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O25H" Then Button25.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O25L" Then Button25.BackColor = Color.Snow
+        If Reply = txtID.Text & "O25H" Then Button25.BackColor = Color.Lime
+        If Reply = txtID.Text & "O25L" Then Button25.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O26H" Then Button26.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O26L" Then Button26.BackColor = Color.Snow
+        If Reply = txtID.Text & "O26H" Then Button26.BackColor = Color.Lime
+        If Reply = txtID.Text & "O26L" Then Button26.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O27H" Then Button27.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O27L" Then Button27.BackColor = Color.Snow
+        If Reply = txtID.Text & "O27H" Then Button27.BackColor = Color.Lime
+        If Reply = txtID.Text & "O27L" Then Button27.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O28H" Then Button28.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O28L" Then Button28.BackColor = Color.Snow
+        If Reply = txtID.Text & "O28H" Then Button28.BackColor = Color.Lime
+        If Reply = txtID.Text & "O28L" Then Button28.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O29H" Then Button29.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O29L" Then Button29.BackColor = Color.Snow
+        If Reply = txtID.Text & "O29H" Then Button29.BackColor = Color.Lime
+        If Reply = txtID.Text & "O29L" Then Button29.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O30H" Then Button30.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O30L" Then Button30.BackColor = Color.Snow
+        If Reply = txtID.Text & "O30H" Then Button30.BackColor = Color.Lime
+        If Reply = txtID.Text & "O30L" Then Button30.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O31H" Then Button31.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O31L" Then Button31.BackColor = Color.Snow
+        If Reply = txtID.Text & "O31H" Then Button31.BackColor = Color.Lime
+        If Reply = txtID.Text & "O31L" Then Button31.BackColor = Color.Snow
 
-        If mystr0 = txtID.Text & "O32H" Then Button32.BackColor = Color.Lime
-        If mystr0 = txtID.Text & "O32L" Then Button32.BackColor = Color.Snow
+        If Reply = txtID.Text & "O32H" Then Button32.BackColor = Color.Lime
+        If Reply = txtID.Text & "O32L" Then Button32.BackColor = Color.Snow
 
 
         SerialPort1.Close()

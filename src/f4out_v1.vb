@@ -127,10 +127,9 @@ L1:
         SerialPort1.ReadTimeout = 2000
         Dim LastData As String = SerialPort1.ReadLine
         txtMsg.Text = LastData
-        Dim DString As Integer = Len(LastData)
         ' This drops the reply's last character before comparing. An empty reply makes the length
         ' -1, and that error goes to L0.
-        LastData = Microsoft.VisualBasic.Left(LastData, DString - 1)
+        LastData = Microsoft.VisualBasic.Left(LastData, Len(LastData) - 1)
         ' Colours change only on an exact echo for this ID. No reply leaves them as they were.
         If LastData = txtID.Text & "O1H" Then Button1.BackColor = Color.Lime
         If LastData = txtID.Text & "O1L" Then Button1.BackColor = Color.Snow

@@ -142,33 +142,30 @@ L1:
 
         SerialPort1.Write(UPort & vbCr)
         SerialPort1.ReadTimeout = 2000
-        Dim d As String
-        d = SerialPort1.ReadLine
-        txtMsg.Text = d
-
-        Dim l As Integer
-        l = Len(d)
+        Dim Reply As String
+        Reply = SerialPort1.ReadLine
+        txtMsg.Text = Reply
 
         ' ReadLine stops at the line feed, so the trailing carriage return is cut here: "1O1H"
         ' plus CR becomes "1O1H". An empty reply gives a negative length and lands in L0.
-        d = Strings.Left(d, l - 1)
+        Reply = Strings.Left(Reply, Len(Reply) - 1)
         ' Only a reply that echoes the current ID and a known command recolours a button.
-        If d = txtID.Text + "O1H" Then Button1.BackColor = Color.Lime
-        If d = txtID.Text + "O1L" Then Button1.BackColor = Color.Snow
-        If d = txtID.Text + "O2H" Then Button2.BackColor = Color.Lime
-        If d = txtID.Text + "O2L" Then Button2.BackColor = Color.Snow
-        If d = txtID.Text + "O3H" Then Button3.BackColor = Color.Lime
-        If d = txtID.Text + "O3L" Then Button3.BackColor = Color.Snow
-        If d = txtID.Text + "O4H" Then Button4.BackColor = Color.Lime
-        If d = txtID.Text + "O4L" Then Button4.BackColor = Color.Snow
-        If d = txtID.Text + "O5H" Then Button5.BackColor = Color.Lime
-        If d = txtID.Text + "O5L" Then Button5.BackColor = Color.Snow
-        If d = txtID.Text + "O6H" Then Button6.BackColor = Color.Lime
-        If d = txtID.Text + "O6L" Then Button6.BackColor = Color.Snow
-        If d = txtID.Text + "O7H" Then Button7.BackColor = Color.Lime
-        If d = txtID.Text + "O7L" Then Button7.BackColor = Color.Snow
-        If d = txtID.Text + "O8H" Then Button8.BackColor = Color.Lime
-        If d = txtID.Text + "O8L" Then Button8.BackColor = Color.Snow
+        If Reply = txtID.Text + "O1H" Then Button1.BackColor = Color.Lime
+        If Reply = txtID.Text + "O1L" Then Button1.BackColor = Color.Snow
+        If Reply = txtID.Text + "O2H" Then Button2.BackColor = Color.Lime
+        If Reply = txtID.Text + "O2L" Then Button2.BackColor = Color.Snow
+        If Reply = txtID.Text + "O3H" Then Button3.BackColor = Color.Lime
+        If Reply = txtID.Text + "O3L" Then Button3.BackColor = Color.Snow
+        If Reply = txtID.Text + "O4H" Then Button4.BackColor = Color.Lime
+        If Reply = txtID.Text + "O4L" Then Button4.BackColor = Color.Snow
+        If Reply = txtID.Text + "O5H" Then Button5.BackColor = Color.Lime
+        If Reply = txtID.Text + "O5L" Then Button5.BackColor = Color.Snow
+        If Reply = txtID.Text + "O6H" Then Button6.BackColor = Color.Lime
+        If Reply = txtID.Text + "O6L" Then Button6.BackColor = Color.Snow
+        If Reply = txtID.Text + "O7H" Then Button7.BackColor = Color.Lime
+        If Reply = txtID.Text + "O7L" Then Button7.BackColor = Color.Snow
+        If Reply = txtID.Text + "O8H" Then Button8.BackColor = Color.Lime
+        If Reply = txtID.Text + "O8L" Then Button8.BackColor = Color.Snow
 
         SerialPort1.Close()
 

@@ -85,8 +85,7 @@ L1:
     End Sub
 
     Private Sub Port()
-        Dim L As Integer
-        Dim UOut As String
+        Dim Reply As String
 
         txtMsg.Text = "Send..."
         On Error GoTo L0
@@ -103,75 +102,73 @@ L1:
         ' ReadLine waits up to one second for a reply ending in the port's NewLine. A timeout
         ' jumps to L0.
         Me.SerialPort1.ReadTimeout = 1000
-        UOut = Me.SerialPort1.ReadLine()
+        Reply = Me.SerialPort1.ReadLine()
 
-        txtMsg.Text = UOut
+        txtMsg.Text = Reply
 
-        L = Len(UOut)
         ' Drops the last character, so "1O1H" followed by a carriage return becomes "1O1H". An
         ' empty reply gives a length of -1, which raises an error and lands in L0.
-        UOut = Microsoft.VisualBasic.Left(UOut, L - 1)
+        Reply = Microsoft.VisualBasic.Left(Reply, Len(Reply) - 1)
         ' report to relay board (ID1 ON=1O1H OFF=1O1L, ID2 ON=2O1H OFF=2O1L, ID3 ON=3O1H OFF=3O1L,
         ' ID1 ON=1O2H OFF=1O2L, ID2 ON=2O2H OFF=2O2L, ID3 ON=3O2H OFF=3O2L,
         ' ID1 ON=1O3H OFF=1O3L, ID2 ON=2O3H OFF=2O3L, ID3 ON=3O3H OFF=3O3L,
         ' ID1 ON=1O4H OFF=1O4L, ID2 ON=2O4H OFF=2O4L, ID3 ON=3O4H OFF=3O4L)
-        If Len(UOut) = 4 Then
+        If Len(Reply) = 4 Then
             ' A four-character reply echoes a switch command. The button for the reported state is
             ' disabled and its opposite enabled. Only single-character board numbers give four
             ' characters, and a reply that matches no board changes nothing.
-            If UOut = txtID1.Text & "O1H" Then cmdID1out1ON.Enabled = False : cmdID1out1OFF.Enabled = True
-            If UOut = txtID1.Text & "O1L" Then cmdID1out1OFF.Enabled = False : cmdID1out1ON.Enabled = True
-            If UOut = txtID1.Text & "O2H" Then cmdID1out2ON.Enabled = False : cmdID1out2OFF.Enabled = True
-            If UOut = txtID1.Text & "O2L" Then cmdID1out2OFF.Enabled = False : cmdID1out2ON.Enabled = True
-            If UOut = txtID1.Text & "O3H" Then cmdID1out3ON.Enabled = False : cmdID1out3OFF.Enabled = True
-            If UOut = txtID1.Text & "O3L" Then cmdID1out3OFF.Enabled = False : cmdID1out3ON.Enabled = True
-            If UOut = txtID1.Text & "O4H" Then cmdID1out4ON.Enabled = False : cmdID1out4OFF.Enabled = True
-            If UOut = txtID1.Text & "O4L" Then cmdID1out4OFF.Enabled = False : cmdID1out4ON.Enabled = True
+            If Reply = txtID1.Text & "O1H" Then cmdID1out1ON.Enabled = False : cmdID1out1OFF.Enabled = True
+            If Reply = txtID1.Text & "O1L" Then cmdID1out1OFF.Enabled = False : cmdID1out1ON.Enabled = True
+            If Reply = txtID1.Text & "O2H" Then cmdID1out2ON.Enabled = False : cmdID1out2OFF.Enabled = True
+            If Reply = txtID1.Text & "O2L" Then cmdID1out2OFF.Enabled = False : cmdID1out2ON.Enabled = True
+            If Reply = txtID1.Text & "O3H" Then cmdID1out3ON.Enabled = False : cmdID1out3OFF.Enabled = True
+            If Reply = txtID1.Text & "O3L" Then cmdID1out3OFF.Enabled = False : cmdID1out3ON.Enabled = True
+            If Reply = txtID1.Text & "O4H" Then cmdID1out4ON.Enabled = False : cmdID1out4OFF.Enabled = True
+            If Reply = txtID1.Text & "O4L" Then cmdID1out4OFF.Enabled = False : cmdID1out4ON.Enabled = True
 
-            If UOut = txtID2.Text & "O1H" Then cmdID2out1ON.Enabled = False : cmdID2out1OFF.Enabled = True
-            If UOut = txtID2.Text & "O1L" Then cmdID2out1OFF.Enabled = False : cmdID2out1ON.Enabled = True
-            If UOut = txtID2.Text & "O2H" Then cmdID2out2ON.Enabled = False : cmdID2out2OFF.Enabled = True
-            If UOut = txtID2.Text & "O2L" Then cmdID2out2OFF.Enabled = False : cmdID2out2ON.Enabled = True
-            If UOut = txtID2.Text & "O3H" Then cmdID2out3ON.Enabled = False : cmdID2out3OFF.Enabled = True
-            If UOut = txtID2.Text & "O3L" Then cmdID2out3OFF.Enabled = False : cmdID2out3ON.Enabled = True
-            If UOut = txtID2.Text & "O4H" Then cmdID2out4ON.Enabled = False : cmdID2out4OFF.Enabled = True
-            If UOut = txtID2.Text & "O4L" Then cmdID2out4OFF.Enabled = False : cmdID2out4ON.Enabled = True
+            If Reply = txtID2.Text & "O1H" Then cmdID2out1ON.Enabled = False : cmdID2out1OFF.Enabled = True
+            If Reply = txtID2.Text & "O1L" Then cmdID2out1OFF.Enabled = False : cmdID2out1ON.Enabled = True
+            If Reply = txtID2.Text & "O2H" Then cmdID2out2ON.Enabled = False : cmdID2out2OFF.Enabled = True
+            If Reply = txtID2.Text & "O2L" Then cmdID2out2OFF.Enabled = False : cmdID2out2ON.Enabled = True
+            If Reply = txtID2.Text & "O3H" Then cmdID2out3ON.Enabled = False : cmdID2out3OFF.Enabled = True
+            If Reply = txtID2.Text & "O3L" Then cmdID2out3OFF.Enabled = False : cmdID2out3ON.Enabled = True
+            If Reply = txtID2.Text & "O4H" Then cmdID2out4ON.Enabled = False : cmdID2out4OFF.Enabled = True
+            If Reply = txtID2.Text & "O4L" Then cmdID2out4OFF.Enabled = False : cmdID2out4ON.Enabled = True
 
-            If UOut = txtID3.Text & "O1H" Then Button1.Enabled = False : Button2.Enabled = True
-            If UOut = txtID3.Text & "O1L" Then Button2.Enabled = False : Button1.Enabled = True
-            If UOut = txtID3.Text & "O2H" Then Button3.Enabled = False : Button4.Enabled = True
-            If UOut = txtID3.Text & "O2L" Then Button4.Enabled = False : Button3.Enabled = True
-            If UOut = txtID3.Text & "O3H" Then Button5.Enabled = False : Button6.Enabled = True
-            If UOut = txtID3.Text & "O3L" Then Button6.Enabled = False : Button5.Enabled = True
-            If UOut = txtID3.Text & "O4H" Then Button7.Enabled = False : Button8.Enabled = True
-            If UOut = txtID3.Text & "O4L" Then Button8.Enabled = False : Button7.Enabled = True
+            If Reply = txtID3.Text & "O1H" Then Button1.Enabled = False : Button2.Enabled = True
+            If Reply = txtID3.Text & "O1L" Then Button2.Enabled = False : Button1.Enabled = True
+            If Reply = txtID3.Text & "O2H" Then Button3.Enabled = False : Button4.Enabled = True
+            If Reply = txtID3.Text & "O2L" Then Button4.Enabled = False : Button3.Enabled = True
+            If Reply = txtID3.Text & "O3H" Then Button5.Enabled = False : Button6.Enabled = True
+            If Reply = txtID3.Text & "O3L" Then Button6.Enabled = False : Button5.Enabled = True
+            If Reply = txtID3.Text & "O4H" Then Button7.Enabled = False : Button8.Enabled = True
+            If Reply = txtID3.Text & "O4L" Then Button8.Enabled = False : Button7.Enabled = True
 
-            If UOut = txtID4.Text & "O1H" Then Button11.Enabled = False : Button12.Enabled = True
-            If UOut = txtID4.Text & "O1L" Then Button12.Enabled = False : Button11.Enabled = True
-            If UOut = txtID4.Text & "O2H" Then Button13.Enabled = False : Button14.Enabled = True
-            If UOut = txtID4.Text & "O2L" Then Button14.Enabled = False : Button13.Enabled = True
-            If UOut = txtID4.Text & "O3H" Then Button15.Enabled = False : Button16.Enabled = True
-            If UOut = txtID4.Text & "O3L" Then Button16.Enabled = False : Button15.Enabled = True
-            If UOut = txtID4.Text & "O4H" Then Button17.Enabled = False : Button18.Enabled = True
-            If UOut = txtID4.Text & "O4L" Then Button18.Enabled = False : Button17.Enabled = True
+            If Reply = txtID4.Text & "O1H" Then Button11.Enabled = False : Button12.Enabled = True
+            If Reply = txtID4.Text & "O1L" Then Button12.Enabled = False : Button11.Enabled = True
+            If Reply = txtID4.Text & "O2H" Then Button13.Enabled = False : Button14.Enabled = True
+            If Reply = txtID4.Text & "O2L" Then Button14.Enabled = False : Button13.Enabled = True
+            If Reply = txtID4.Text & "O3H" Then Button15.Enabled = False : Button16.Enabled = True
+            If Reply = txtID4.Text & "O3L" Then Button16.Enabled = False : Button15.Enabled = True
+            If Reply = txtID4.Text & "O4H" Then Button17.Enabled = False : Button18.Enabled = True
+            If Reply = txtID4.Text & "O4L" Then Button18.Enabled = False : Button17.Enabled = True
 
-        ElseIf Len(UOut) > 4 Then
+        ElseIf Len(Reply) > 4 Then
             'report to label
-            Dim Val1 As String
+            Dim ValueName As String
             ' A longer reply is read as a value: the first five characters name the board and
             ' value, and the rest is the value. For example, "1V01=23.5" puts "23.5" in
             ' LabelID1v1. A reply of exactly five characters leaves the matching label blank.
-            Val1 = Microsoft.VisualBasic.Left(UOut, 5)
-            L = Len(UOut) - 5
-            UOut = Microsoft.VisualBasic.Right(UOut, L)
-            If Val1 = txtID1.Text & "V01=" Then LabelID1v1.Text = UOut
-            If Val1 = txtID1.Text & "V02=" Then LabelID1v2.Text = UOut
-            If Val1 = txtID2.Text & "V01=" Then LabelID2v1.Text = UOut
-            If Val1 = txtID2.Text & "V02=" Then LabelID2v2.Text = UOut
-            If Val1 = txtID3.Text & "V01=" Then LabelID3v1.Text = UOut
-            If Val1 = txtID3.Text & "V02=" Then LabelID3v2.Text = UOut
-            If Val1 = txtID4.Text & "V01=" Then LabelID4v1.Text = UOut
-            If Val1 = txtID4.Text & "V02=" Then LabelID4v2.Text = UOut
+            ValueName = Microsoft.VisualBasic.Left(Reply, 5)
+            Reply = Microsoft.VisualBasic.Right(Reply, Len(Reply) - 5)
+            If ValueName = txtID1.Text & "V01=" Then LabelID1v1.Text = Reply
+            If ValueName = txtID1.Text & "V02=" Then LabelID1v2.Text = Reply
+            If ValueName = txtID2.Text & "V01=" Then LabelID2v1.Text = Reply
+            If ValueName = txtID2.Text & "V02=" Then LabelID2v2.Text = Reply
+            If ValueName = txtID3.Text & "V01=" Then LabelID3v1.Text = Reply
+            If ValueName = txtID3.Text & "V02=" Then LabelID3v2.Text = Reply
+            If ValueName = txtID4.Text & "V01=" Then LabelID4v1.Text = Reply
+            If ValueName = txtID4.Text & "V02=" Then LabelID4v2.Text = Reply
         End If
 
         Me.SerialPort1.Close()
