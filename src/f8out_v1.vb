@@ -136,7 +136,7 @@ L1:
         On Error GoTo L0
 
         SerialPort1.PortName = "COM" + txtCom.Text
-        SerialPort1.BaudRate = CInt(txtBaud.Text)
+        SerialPort1.BaudRate = txtBaud.Text
         SerialPort1.Open()
         SerialPort1.Write(vbCr)
 
